@@ -1,0 +1,42 @@
+Imports System.Xml.Serialization
+
+Namespace ns_evtIrrfBenef
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("xsd", "4.8.3928.0"),  _
+ System.SerializableAttribute(),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code"),  _
+ System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://www.esocial.gov.br/schema/evt/evtIrrfBenef/v_S_01_00_00")>  _
+Partial Public Class T_ideEmpregador
+    
+    ''' <summary>
+    ''' Employer identification for the evtIrrfBenef namespace only. The same-named classes in the
+    ''' other event namespaces are separate types and cannot be assigned here.
+    ''' </summary>
+    Private tpInscField As Short
+    
+    Private nrInscField As String
+    
+    ''' <summary>
+    ''' A Short has no Specified flag, so it is always written, as 0 if never set.
+    ''' </summary>
+    Public Property tpInsc() As Short
+        Get
+            Return Me.tpInscField
+        End Get
+        Set
+            Me.tpInscField = value
+        End Set
+    End Property
+    
+    Public Property nrInsc() As String
+        Get
+            Return Me.nrInscField
+        End Get
+        Set
+            Me.nrInscField = value
+        End Set
+    End Property
+End Class
+
+End Namespace
