@@ -1,0 +1,48 @@
+Imports System.Xml.Serialization
+
+Namespace ns_evtTSVAltContr
+    
+    ''' <summary>
+    ''' Document root: XmlRoot names the root element eSocial in the event namespace. Its
+    ''' only child is evtTSVAltContr.
+    ''' </summary>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("xsd", "4.8.3928.0"),  _
+     System.SerializableAttribute(),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=true, [Namespace]:="http://www.esocial.gov.br/schema/evt/evtTSVAltContr/v_S_01_00_00"),  _
+     System.Xml.Serialization.XmlRootAttribute([Namespace]:="http://www.esocial.gov.br/schema/evt/evtTSVAltContr/v_S_01_00_00", IsNullable:=false)>  _
+    Public Class eSocial
+        
+        Private evtTSVAltContrField As New EvtTSVAltContr()
+        
+        Public Property evtTSVAltContr() As EvtTSVAltContr
+            Get
+                Return Me.evtTSVAltContrField
+            End Get
+            Set
+                Me.evtTSVAltContrField = value
+            End Set
+        End Property
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("xsd", "4.8.3928.0"),  _
+     System.SerializableAttribute(),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=true, [Namespace]:="http://www.esocial.gov.br/schema/evt/evtTSVAltContr/v_S_01_00_00")>  _
+    Public Class EvtTSVAltContr
+        
+        Private idField As String
+        
+        <System.Xml.Serialization.XmlAttributeAttribute(DataType:="ID")>  _
+        Public Property Id() As String
+            Get
+                Return Me.idField
+            End Get
+            Set
+                Me.idField = value
+            End Set
+        End Property
+    End Class
+End Namespace
