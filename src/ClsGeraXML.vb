@@ -682,6 +682,7 @@ Public Class ClsGeraXML
                 lErl = 854
             End If
         Catch ex As Exception
+            Throw
         End Try
         Return 0
 
@@ -1017,7 +1018,8 @@ Public Class ClsGeraXML
     End Function
     ''' <summary>
     ''' Writes the batch to &lt;folder&gt;&lt;protocol id in upper case&gt;.xml, e.g. "abc123" gives
-    ''' "ABC123.xml". Unlike the event writers, the name has no form-code prefix.
+    ''' "ABC123.xml". Unlike the event writers, the name has no form-code prefix. A failed write
+    ''' returns its Err.Number instead, e.g. 76 when the folder is missing.
     ''' </summary>
     Private Function fEnvioLoteEventos(ByVal pEvento As Object, ByVal pProtocoloID As String) As Integer
         Dim lDoc As New XmlDocument
@@ -1040,7 +1042,7 @@ Public Class ClsGeraXML
             End Using
 
         Catch ex As Exception
-            Return ex.Message & " - Trace: " & ex.StackTrace
+            Return Err.Number
         End Try
         Return 0
     End Function

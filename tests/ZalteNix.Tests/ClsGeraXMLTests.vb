@@ -171,8 +171,16 @@ Public Class ClsGeraXMLTests
     End Sub
 
     <Fact>
+    Public Sub LoteDeEnvioSemPastaDevolveONumeroDoErro()
+        mGerador.CaminhoArquivo = Path.Combine(mPasta, "falta")
+
+        Assert.Equal(76, mGerador.GerarLote(Tipo.ComEnvioLoteEventos, New NS_EnvioLoteEventos.eSocial, "p1"))
+    End Sub
+
+    <Fact>
     Public Sub EventoDeOutroTipoLancaInvalidCast()
         Assert.Throws(Of InvalidCastException)(Function() mGerador.GerarArquivo(Tipo.EvtAdmissao, New ns_evtDeslig.eSocial))
+        Assert.Throws(Of InvalidCastException)(Function() mGerador.GerarArquivo(Tipo.EvtTabEstab, New ns_evtDeslig.eSocial))
     End Sub
 
     <Fact>
