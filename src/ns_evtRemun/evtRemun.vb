@@ -111,11 +111,9 @@ Namespace ns_evtRemun
         Private infoPerAntField() As EvtRemunDmDevIdeADC
         
         ''' <summary>
-        ''' Because the field starts as a new instance, infoComplCont is written even when nothing
-        ''' in it was set. A fresh instance writes an empty infoComplCont element. Assign Nothing to
-        ''' leave it out.
+        ''' Stays Nothing, so infoComplCont is left out until a caller assigns an instance.
         ''' </summary>
-        Private infoComplContField As New EvtRemunDmDevInfoComplCont()
+        Private infoComplContField As EvtRemunDmDevInfoComplCont
         
         Public Property ideDmDev() As String
             Get
@@ -292,10 +290,9 @@ Namespace ns_evtRemun
         Private itensRemunField() As T_itensRemun
         
         ''' <summary>
-        ''' Starts as a new instance, so infoAgNocivo is emitted whenever the reference is not
-        ''' Nothing, including when it was never filled.
+        ''' Stays Nothing, so infoAgNocivo is left out until a caller assigns an instance.
         ''' </summary>
-        Private infoAgNocivoField As New T_infoAgNocivo()
+        Private infoAgNocivoField As T_infoAgNocivo
         
         Public Property matricula() As String
             Get
@@ -551,9 +548,9 @@ Namespace ns_evtRemun
         Private itensRemunField() As T_itensRemun
         
         ''' <summary>
-        ''' A non-Nothing reference always emits infoAgNocivo; assign Nothing to leave it out.
+        ''' A non-Nothing reference always emits infoAgNocivo; it stays Nothing until assigned.
         ''' </summary>
-        Private infoAgNocivoField As New T_infoAgNocivo()
+        Private infoAgNocivoField As T_infoAgNocivo
         
         Public Property matricula() As String
             Get

@@ -98,6 +98,23 @@ Public Class ClsGeraXMLTests
     End Sub
 
     <Fact>
+    Public Sub RemuneracaoNaoGravaBlocosOpcionaisNaoPreenchidos()
+        Dim evento As New ns_evtRemun.eSocial
+        evento.evtRemun.Id = "ID4"
+        Dim atual As New ns_evtRemun.EvtRemunDmDevIdeEstabLot With {.remunPerApur = {New ns_evtRemun.EvtRemunDmDevIdeEstabLotRemunPerApur With {.matricula = "M1"}}}
+        Dim anterior As New ns_evtRemun.EvtRemunDmDevIdeADCIdePeriodoIdeEstabLot With {.remunPerAnt = {New ns_evtRemun.EvtRemunDmDevIdeADCIdePeriodoIdeEstabLotRemunPerAnt With {.matricula = "M1"}}}
+        evento.evtRemun.dmDev = {New ns_evtRemun.EvtRemunDmDev With {.ideDmDev = "D1", .infoPerApur = {atual},
+            .infoPerAnt = {New ns_evtRemun.EvtRemunDmDevIdeADC With {.idePeriodo = {New ns_evtRemun.EvtRemunDmDevIdeADCIdePeriodo With {.ideEstabLot = {anterior}}}}}}}
+
+        Assert.Equal(0, mGerador.GerarArquivo(Tipo.EvtRemun, evento))
+        Dim doc As XmlDocument = Carrega("S1200_ID4.xml")
+        Dim ns As XmlNamespaceManager = Nomes(doc)
+        Assert.Equal(2, doc.SelectNodes("//e:matricula", ns).Count)
+        Assert.Null(doc.SelectSingleNode("//e:infoComplCont", ns))
+        Assert.Null(doc.SelectSingleNode("//e:infoAgNocivo", ns))
+    End Sub
+
+    <Fact>
     Public Sub CriadoComoComGravaPelaInterface()
         Dim objeto As Object = CreateObject("ZalteNix.ClsGeraXML")
         objeto.CaminhoArquivo = mPasta
