@@ -416,7 +416,7 @@ Public Class ClsGeraXML
                 ' Runs before the Using closes the file, so the entry means serialization
                 ' finished, not that the file is flushed. The line holds only the form code, not
                 ' the Id.
-                gravaLog(lType.ToUpper & "")
+                gravaLog(lType.ToUpper)
             End Using
             Return 0
         End If
@@ -672,14 +672,9 @@ Public Class ClsGeraXML
                 Return 1
             Else
                 Dim serializador As XmlSerializer = New XmlSerializer(lEvento.GetType)
-                Dim lErl As Integer
-                lErl = 850
                 Using sw As StreamWriter = New StreamWriter(Me.mCaminhoArquivo & lType.ToUpper & "_" & lEvento.evtTabEstab.Id.ToUpper & ".xml")
-                    lErl = 851
                     serializador.Serialize(sw, lEvento)
                 End Using
-                lErl = 853
-                lErl = 854
             End If
         Catch ex As Exception
             Throw
@@ -1022,7 +1017,6 @@ Public Class ClsGeraXML
     ''' returns its Err.Number instead, e.g. 76 when the folder is missing.
     ''' </summary>
     Private Function fEnvioLoteEventos(ByVal pEvento As Object, ByVal pProtocoloID As String) As Integer
-        Dim lDoc As New XmlDocument
         Try
 
 
@@ -1038,7 +1032,7 @@ Public Class ClsGeraXML
             Using sw As StreamWriter = New StreamWriter(Me.mCaminhoArquivo & pProtocoloID.ToUpper & ".xml")
                 serializador.Serialize(sw, lEvento)
                 ' The log line is the protocol id only, written while the file is still open.
-                gravaLog(pProtocoloID.ToUpper & "")
+                gravaLog(pProtocoloID.ToUpper)
             End Using
 
         Catch ex As Exception
