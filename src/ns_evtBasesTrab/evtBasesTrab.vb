@@ -367,5 +367,402 @@ Namespace ns_evtBasesTrab
             End Set
         End Property
     End Class
-    
+
+    ''' <summary>
+    ''' natAtividade and qtdDiasTrab are optional. Each is written only when its Specified flag is
+    ''' True; codCBO is omitted when Nothing.
+    ''' </summary>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("xsd", "4.8.3928.0"), _
+     System.SerializableAttribute(), _
+     System.Diagnostics.DebuggerStepThroughAttribute(), _
+     System.ComponentModel.DesignerCategoryAttribute("code"), _
+     System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=True, Namespace:="http://www.esocial.gov.br/schema/evt/evtBasesTrab/v_S_01_00_00")> _
+    Public Class EvtBasesTrabIdeTrabalhadorInfoComplInfoComplCont
+
+        Private codCBOField As String
+
+        Private natAtividadeField As Short
+
+        Private natAtividadeFieldSpecified As Boolean
+
+        Private qtdDiasTrabField As Short
+
+        Private qtdDiasTrabFieldSpecified As Boolean
+
+        Public Property codCBO() As String
+            Get
+                Return Me.codCBOField
+            End Get
+            Set(ByVal value As String)
+                Me.codCBOField = value
+            End Set
+        End Property
+
+        Public Property natAtividade() As Short
+            Get
+                Return Me.natAtividadeField
+            End Get
+            Set(ByVal value As Short)
+                Me.natAtividadeField = value
+            End Set
+        End Property
+
+        ''' <summary>
+        ''' Must be True for natAtividade to be written, even when the value is nonzero.
+        ''' </summary>
+        <System.Xml.Serialization.XmlIgnoreAttribute()> _
+        Public Property natAtividadeSpecified() As Boolean
+            Get
+                Return Me.natAtividadeFieldSpecified
+            End Get
+            Set(ByVal value As Boolean)
+                Me.natAtividadeFieldSpecified = value
+            End Set
+        End Property
+
+        Public Property qtdDiasTrab() As Short
+            Get
+                Return Me.qtdDiasTrabField
+            End Get
+            Set(ByVal value As Short)
+                Me.qtdDiasTrabField = value
+            End Set
+        End Property
+
+        ''' <summary>
+        ''' Must be True for qtdDiasTrab to be written. Without it, a day count of 0 and an absent
+        ''' count are indistinguishable.
+        ''' </summary>
+        <System.Xml.Serialization.XmlIgnoreAttribute()> _
+        Public Property qtdDiasTrabSpecified() As Boolean
+            Get
+                Return Me.qtdDiasTrabFieldSpecified
+            End Get
+            Set(ByVal value As Boolean)
+                Me.qtdDiasTrabFieldSpecified = value
+            End Set
+        End Property
+    End Class
+
+
+    ''' <summary>
+    ''' Members are written in declaration order. infoCategIncid entries follow codLotacao as
+    ''' repeated siblings.
+    ''' </summary>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("xsd", "4.8.3928.0"), _
+     System.SerializableAttribute(), _
+     System.Diagnostics.DebuggerStepThroughAttribute(), _
+     System.ComponentModel.DesignerCategoryAttribute("code"), _
+     System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=True, Namespace:="http://www.esocial.gov.br/schema/evt/evtBasesTrab/v_S_01_00_00")> _
+    Public Class EvtBasesTrabIdeEstabLot
+
+        Private tpInscField As Short
+
+        Private nrInscField As String
+
+        Private codLotacaoField As String
+
+        Private infoCategIncidField() As EvtBasesTrabIdeEstabLotInfoCategIncid
+
+        Public Property tpInsc() As Short
+            Get
+                Return Me.tpInscField
+            End Get
+            Set(ByVal value As Short)
+                Me.tpInscField = value
+            End Set
+        End Property
+
+        Public Property nrInsc() As String
+            Get
+                Return Me.nrInscField
+            End Get
+            Set(ByVal value As String)
+                Me.nrInscField = value
+            End Set
+        End Property
+
+        Public Property codLotacao() As String
+            Get
+                Return Me.codLotacaoField
+            End Get
+            Set(ByVal value As String)
+                Me.codLotacaoField = value
+            End Set
+        End Property
+
+        ''' <summary>
+        ''' No wrapper element. Nothing or an empty array writes no infoCategIncid.
+        ''' </summary>
+        <System.Xml.Serialization.XmlElementAttribute("infoCategIncid")> _
+        Public Property infoCategIncid() As EvtBasesTrabIdeEstabLotInfoCategIncid()
+            Get
+                Return Me.infoCategIncidField
+            End Get
+            Set(ByVal value As EvtBasesTrabIdeEstabLotInfoCategIncid())
+                Me.infoCategIncidField = value
+            End Set
+        End Property
+    End Class
+
+
+    ''' <summary>
+    ''' indSimples is optional through its flag. The three arrays are written as repeated siblings,
+    ''' in declaration order.
+    ''' </summary>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("xsd", "4.8.3928.0"), _
+     System.SerializableAttribute(), _
+     System.Diagnostics.DebuggerStepThroughAttribute(), _
+     System.ComponentModel.DesignerCategoryAttribute("code"), _
+     System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=True, Namespace:="http://www.esocial.gov.br/schema/evt/evtBasesTrab/v_S_01_00_00")> _
+    Public Class EvtBasesTrabIdeEstabLotInfoCategIncid
+
+        Private matriculaField As String
+
+        Private codCategField As String
+
+        Private indSimplesField As Short
+
+        Private indSimplesFieldSpecified As Boolean
+
+        Private infoBaseCSField() As EvtBasesTrabIdeEstabLotInfoCategIncidInfoBaseCS
+
+        Private calcTercField() As EvtBasesTrabIdeEstabLotInfoCategIncidCalcTerc
+
+        Private infoPerRefField() As EvtBasesTrabIdeEstabLotInfoCategIncidInfoPerRef
+
+        Public Property matricula() As String
+            Get
+                Return Me.matriculaField
+            End Get
+            Set(ByVal value As String)
+                Me.matriculaField = value
+            End Set
+        End Property
+
+        ''' <summary>
+        ''' Held as a String for the same reason as other xs:integer members. Nothing here checks
+        ''' the content.
+        ''' </summary>
+        <System.Xml.Serialization.XmlElementAttribute(DataType:="integer")> _
+        Public Property codCateg() As String
+            Get
+                Return Me.codCategField
+            End Get
+            Set(ByVal value As String)
+                Me.codCategField = value
+            End Set
+        End Property
+
+        Public Property indSimples() As Short
+            Get
+                Return Me.indSimplesField
+            End Get
+            Set(ByVal value As Short)
+                Me.indSimplesField = value
+            End Set
+        End Property
+
+        ''' <summary>
+        ''' Must be True for indSimples to be written.
+        ''' </summary>
+        <System.Xml.Serialization.XmlIgnoreAttribute()> _
+        Public Property indSimplesSpecified() As Boolean
+            Get
+                Return Me.indSimplesFieldSpecified
+            End Get
+            Set(ByVal value As Boolean)
+                Me.indSimplesFieldSpecified = value
+            End Set
+        End Property
+
+        ''' <summary>
+        ''' Repeated infoBaseCS siblings with no wrapper. Nothing writes none.
+        ''' </summary>
+        <System.Xml.Serialization.XmlElementAttribute("infoBaseCS")> _
+        Public Property infoBaseCS() As EvtBasesTrabIdeEstabLotInfoCategIncidInfoBaseCS()
+            Get
+                Return Me.infoBaseCSField
+            End Get
+            Set(ByVal value As EvtBasesTrabIdeEstabLotInfoCategIncidInfoBaseCS())
+                Me.infoBaseCSField = value
+            End Set
+        End Property
+
+        ''' <summary>
+        ''' Repeated calcTerc siblings with no wrapper. Nothing writes none.
+        ''' </summary>
+        <System.Xml.Serialization.XmlElementAttribute("calcTerc")> _
+        Public Property calcTerc() As EvtBasesTrabIdeEstabLotInfoCategIncidCalcTerc()
+            Get
+                Return Me.calcTercField
+            End Get
+            Set(ByVal value As EvtBasesTrabIdeEstabLotInfoCategIncidCalcTerc())
+                Me.calcTercField = value
+            End Set
+        End Property
+
+        ''' <summary>
+        ''' Repeated infoPerRef siblings with no wrapper. Nothing writes none.
+        ''' </summary>
+        <System.Xml.Serialization.XmlElementAttribute("infoPerRef")> _
+        Public Property infoPerRef() As EvtBasesTrabIdeEstabLotInfoCategIncidInfoPerRef()
+            Get
+                Return Me.infoPerRefField
+            End Get
+            Set(ByVal value As EvtBasesTrabIdeEstabLotInfoCategIncidInfoPerRef())
+                Me.infoPerRefField = value
+            End Set
+        End Property
+    End Class
+
+
+    ''' <summary>
+    ''' perRef is plain text with no format check here. Both arrays are written as repeated siblings
+    ''' after it.
+    ''' </summary>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("xsd", "4.8.3928.0"), _
+     System.SerializableAttribute(), _
+     System.Diagnostics.DebuggerStepThroughAttribute(), _
+     System.ComponentModel.DesignerCategoryAttribute("code"), _
+     System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=True, Namespace:="http://www.esocial.gov.br/schema/evt/evtBasesTrab/v_S_01_00_00")> _
+    Public Class EvtBasesTrabIdeEstabLotInfoCategIncidInfoPerRef
+
+        Private perRefField As String
+
+        Private ideADCField() As EvtBasesTrabIdeEstabLotInfoCategIncidInfoPerRefIdeADC
+
+        Private detInfoPerRefField() As EvtBasesTrabIdeEstabLotInfoCategIncidInfoPerRefDetInfoPerRef
+
+        Public Property perRef() As String
+            Get
+                Return Me.perRefField
+            End Get
+            Set(ByVal value As String)
+                Me.perRefField = value
+            End Set
+        End Property
+
+        ''' <summary>
+        ''' Repeated ideADC siblings with no wrapper. Nothing writes none.
+        ''' </summary>
+        <System.Xml.Serialization.XmlElementAttribute("ideADC")> _
+        Public Property ideADC() As EvtBasesTrabIdeEstabLotInfoCategIncidInfoPerRefIdeADC()
+            Get
+                Return Me.ideADCField
+            End Get
+            Set(ByVal value As EvtBasesTrabIdeEstabLotInfoCategIncidInfoPerRefIdeADC())
+                Me.ideADCField = value
+            End Set
+        End Property
+
+        ''' <summary>
+        ''' Repeated detInfoPerRef siblings, written after every ideADC entry because of declaration
+        ''' order.
+        ''' </summary>
+        <System.Xml.Serialization.XmlElementAttribute("detInfoPerRef")> _
+        Public Property detInfoPerRef() As EvtBasesTrabIdeEstabLotInfoCategIncidInfoPerRefDetInfoPerRef()
+            Get
+                Return Me.detInfoPerRefField
+            End Get
+            Set(ByVal value As EvtBasesTrabIdeEstabLotInfoCategIncidInfoPerRefDetInfoPerRef())
+                Me.detInfoPerRefField = value
+            End Set
+        End Property
+    End Class
+
+
+    ''' <summary>
+    ''' dtAcConv and remunSuc are optional through their flags. tpAcConv and dsc are omitted when
+    ''' Nothing.
+    ''' </summary>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("xsd", "4.8.3928.0"), _
+     System.SerializableAttribute(), _
+     System.Diagnostics.DebuggerStepThroughAttribute(), _
+     System.ComponentModel.DesignerCategoryAttribute("code"), _
+     System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=True, Namespace:="http://www.esocial.gov.br/schema/evt/evtBasesTrab/v_S_01_00_00")> _
+    Public Class EvtBasesTrabIdeEstabLotInfoCategIncidInfoPerRefIdeADC
+
+        Private dtAcConvField As Date
+
+        Private dtAcConvFieldSpecified As Boolean
+
+        Private tpAcConvField As String
+
+        Private dscField As String
+
+        Private remunSucField As String
+
+        Private remunSucFieldSpecified As Boolean
+
+        ''' <summary>
+        ''' The "date" data type writes only the calendar part, as yyyy-MM-dd. Any time of day on
+        ''' the value is lost on output.
+        ''' </summary>
+        <System.Xml.Serialization.XmlElementAttribute(DataType:="date")> _
+        Public Property dtAcConv() As Date
+            Get
+                Return Me.dtAcConvField
+            End Get
+            Set(ByVal value As Date)
+                Me.dtAcConvField = value
+            End Set
+        End Property
+
+        ''' <summary>
+        ''' A Date left unset holds Date.MinValue. Keeping this flag False omits the element instead
+        ''' of writing that placeholder.
+        ''' </summary>
+        <System.Xml.Serialization.XmlIgnoreAttribute()> _
+        Public Property dtAcConvSpecified() As Boolean
+            Get
+                Return Me.dtAcConvFieldSpecified
+            End Get
+            Set(ByVal value As Boolean)
+                Me.dtAcConvFieldSpecified = value
+            End Set
+        End Property
+
+        Public Property tpAcConv() As String
+            Get
+                Return Me.tpAcConvField
+            End Get
+            Set(ByVal value As String)
+                Me.tpAcConvField = value
+            End Set
+        End Property
+
+        Public Property dsc() As String
+            Get
+                Return Me.dscField
+            End Get
+            Set(ByVal value As String)
+                Me.dscField = value
+            End Set
+        End Property
+
+        Public Property remunSuc() As String
+            Get
+                Return Me.remunSucField
+            End Get
+            Set(ByVal value As String)
+                Me.remunSucField = value
+            End Set
+        End Property
+
+        ''' <summary>
+        ''' remunSuc is a String but is still gated by this flag, so a non-null value is dropped
+        ''' from the output while the flag is False.
+        ''' </summary>
+        <System.Xml.Serialization.XmlIgnoreAttribute()> _
+        Public Property remunSucSpecified() As Boolean
+            Get
+                Return Me.remunSucFieldSpecified
+            End Get
+            Set(ByVal value As Boolean)
+                Me.remunSucFieldSpecified = value
+            End Set
+        End Property
+    End Class
+
 End Namespace

@@ -36,4 +36,173 @@ Namespace ns_evtCdBenAlt
 		'''<remarks/>
 		<System.Xml.Serialization.XmlEnumAttribute("99")>  Item99
 	End Enum
+
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("xsd", "4.8.3928.0"),  _
+     System.SerializableAttribute(),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://www.esocial.gov.br/schema/evt/evtCdBenAlt/v_S_01_00_00")>  _
+    Partial Public Class T_ideBeneficio
+
+        Private cpfBenefField As String
+
+        Private nrBeneficioField As String
+
+        Public Property cpfBenef() As String
+            Get
+                Return Me.cpfBenefField
+            End Get
+            Set(ByVal value As String)
+                Me.cpfBenefField = value
+            End Set
+        End Property
+
+        Public Property nrBeneficio() As String
+            Get
+                Return Me.nrBeneficioField
+            End Get
+            Set(ByVal value As String)
+                Me.nrBeneficioField = value
+            End Set
+        End Property
+    End Class
+
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("xsd", "4.8.3928.0"),  _
+     System.SerializableAttribute(),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://www.esocial.gov.br/schema/evt/evtCdBenAlt/v_S_01_00_00")>  _
+    Partial Public Class T_ideEmpregador_cnpj
+
+        Private tpInscField As Short
+
+        Private nrInscField As String
+
+        Public Property tpInsc() As Short
+            Get
+                Return Me.tpInscField
+            End Get
+            Set(ByVal value As Short)
+                Me.tpInscField = value
+            End Set
+        End Property
+
+        Public Property nrInsc() As String
+            Get
+                Return Me.nrInscField
+            End Get
+            Set(ByVal value As String)
+                Me.nrInscField = value
+            End Set
+        End Property
+    End Class
+
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("xsd", "4.8.3928.0"),  _
+     System.SerializableAttribute(),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=True, [Namespace]:="http://www.esocial.gov.br/schema/evt/evtCdBenAlt/v_S_01_00_00")>  _
+    Partial Public Class EvtCdBenAltInfoBenAlteracao
+
+        Private dtAltBeneficioField As Date
+
+        Private dadosBeneficioField As New EvtCdBenAltInfoBenAlteracaoDadosBeneficio
+
+        <System.Xml.Serialization.XmlElementAttribute(DataType:="date")>  _
+        Public Property dtAltBeneficio() As Date
+            Get
+                Return Me.dtAltBeneficioField
+            End Get
+            Set(ByVal value As Date)
+                Me.dtAltBeneficioField = value
+            End Set
+        End Property
+
+        Public Property dadosBeneficio() As EvtCdBenAltInfoBenAlteracaoDadosBeneficio
+            Get
+                Return Me.dadosBeneficioField
+            End Get
+            Set(ByVal value As EvtCdBenAltInfoBenAlteracaoDadosBeneficio)
+                Me.dadosBeneficioField = value
+            End Set
+        End Property
+
+    End Class
+
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("xsd", "4.8.3928.0"),  _
+     System.SerializableAttribute(),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=True, [Namespace]:="http://www.esocial.gov.br/schema/evt/evtCdBenAlt/v_S_01_00_00")>  _
+    Partial Public Class EvtCdBenAltInfoBenAlteracaoDadosBeneficio
+
+        Private tpBeneficioField As String
+
+        Private tpPlanRPField As Short
+
+        Private dscField As String
+
+        Private indSuspensaoField As String
+
+        Private infoPenMorteField As New EvtCdBenAltInfoBenAlteracaoDadosBeneficioInfoPenMorte
+
+        Private suspensaoField As New EvtCdBenAltInfoBenAlteracaoDadosBeneficioSuspensao
+
+        <System.Xml.Serialization.XmlElementAttribute(DataType:="integer")>  _
+        Public Property tpBeneficio() As String
+            Get
+                Return Me.tpBeneficioField
+            End Get
+            Set(ByVal value As String)
+                Me.tpBeneficioField = value
+            End Set
+        End Property
+
+        Public Property tpPlanRP() As Short
+            Get
+                Return Me.tpPlanRPField
+            End Get
+            Set(ByVal value As Short)
+                Me.tpPlanRPField = value
+            End Set
+        End Property
+
+        Public Property dsc() As String
+            Get
+                Return Me.dscField
+            End Get
+            Set(ByVal value As String)
+                Me.dscField = value
+            End Set
+        End Property
+
+        Public Property indSuspensao() As String
+            Get
+                Return Me.indSuspensaoField
+            End Get
+            Set(ByVal value As String)
+                Me.indSuspensaoField = value
+            End Set
+        End Property
+
+        Public Property infoPenMorte() As EvtCdBenAltInfoBenAlteracaoDadosBeneficioInfoPenMorte
+            Get
+                Return Me.infoPenMorteField
+            End Get
+            Set(ByVal value As EvtCdBenAltInfoBenAlteracaoDadosBeneficioInfoPenMorte)
+                Me.infoPenMorteField = value
+            End Set
+        End Property
+
+        Public Property suspensao() As EvtCdBenAltInfoBenAlteracaoDadosBeneficioSuspensao
+            Get
+                Return Me.suspensaoField
+            End Get
+            Set(ByVal value As EvtCdBenAltInfoBenAlteracaoDadosBeneficioSuspensao)
+                Me.suspensaoField = value
+            End Set
+        End Property
+
+    End Class
+
 End Namespace
